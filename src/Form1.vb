@@ -108,7 +108,7 @@ Public Class Form1
         Form7.game_logo.BackgroundImage = SETTINGS.logo_img.Image
         Form7.Text = SETTINGS.Gamename.Text & SETTINGS.Ver.Text
         Form8.BackgroundImage = SETTINGS.background_img.Image
-        Form7.game_logo.BackgroundImage = SETTINGS.logo_img.Image
+        Form8.game_logo.BackgroundImage = SETTINGS.logo_img.Image
         Form8.Text = SETTINGS.Gamename.Text & SETTINGS.Ver.Text
         Form8.Icon = SETTINGS.Icon
         ' Form9 gets only the title; its background, logo and icon stay as set in its designer.

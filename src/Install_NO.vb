@@ -1,0 +1,3 @@
+Public Class Install_NO
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Install_SW
+
+End Class
