@@ -22,6 +22,7 @@ Partial Class SETTINGS
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SETTINGS))
         Me.entry_img = New System.Windows.Forms.PictureBox()
         Me.background_img = New System.Windows.Forms.PictureBox()
         Me.logo_img = New System.Windows.Forms.PictureBox()
@@ -54,6 +55,7 @@ Partial Class SETTINGS
         '
         'logo_img
         '
+        Me.logo_img.Image = CType(resources.GetObject("logo_img.Image"), System.Drawing.Image)
         Me.logo_img.Location = New System.Drawing.Point(344, 12)
         Me.logo_img.Name = "logo_img"
         Me.logo_img.Size = New System.Drawing.Size(160, 100)
