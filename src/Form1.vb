@@ -3,7 +3,7 @@ Public Class Form1
     ''' Opens the installer and disables all three front buttons so further clicks do nothing;
     ''' nothing in this form enables them again.
     ''' </summary>
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles front_install.Click
+    Private Sub front_install_Click(sender As Object, e As EventArgs) Handles front_install.Click
         Form2.Show()
         front_install.Enabled = False
         front_support.Enabled = False
@@ -13,7 +13,7 @@ Public Class Form1
     ''' <summary>
     ''' End stops the process at once, and other open forms get no normal close.
     ''' </summary>
-    Private Sub PictureBox14_Click(sender As Object, e As EventArgs) Handles front_exit.Click
+    Private Sub front_exit_Click(sender As Object, e As EventArgs) Handles front_exit.Click
         End
     End Sub
 
